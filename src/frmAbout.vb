@@ -1,0 +1,13 @@
+Public Class frmAbout
+
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblProductName.Text = My.Application.Info.ProductName
+        lblVersion.Text = "Version " & My.Application.Info.Version.ToString
+        lblCompanyName.Text = My.Application.Info.CompanyName
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
+
+End Class
