@@ -9,9 +9,13 @@ Namespace PostalCodeWorldMexico_WebService
     Public Class PostalCodeWorldMexico_WebService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
 
+        ' Read before the first MyBase.New(): Mono's SoapHttpClientProtocol puts a configuration
+        ' system of its own in place, which does not always read App.config.
+        Private Shared ReadOnly ServiceUrl As String = System.Configuration.ConfigurationManager.AppSettings("PostalCodeWorldMexicoDesktop.PostalCodeWorldMexico_WebService.PostalCodeWorldMexico_WebService")
+
         Public Sub New()
             MyBase.New()
-            Me.Url = System.Configuration.ConfigurationManager.AppSettings("PostalCodeWorldMexicoDesktop.PostalCodeWorldMexico_WebService.PostalCodeWorldMexico_WebService")
+            Me.Url = ServiceUrl
         End Sub
 
         <System.Web.Services.Protocols.SoapDocumentMethod("http://tempuri.org/PostalCodeWorld_Mexico", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)> _
