@@ -51,6 +51,8 @@ Partial Public Class frmPostalCodeWorldMexico
                 Dim frmFRMFreeLicense As New frmFreeLicense
                 frmFRMFreeLicense.Owner = Me
                 frmFRMFreeLicense.ShowDialog(Me)
+                ' Mono raises no Activated when a dialog closes, so the new key is shown here.
+                CheckPanel()
                 frmFRMFreeLicense = Nothing
 
             Case "Subscribe"
@@ -123,6 +125,8 @@ Partial Public Class frmPostalCodeWorldMexico
         ' reports its own errors, so Process still runs.
         SaveSetting()
         Process()
+        ' Mono raises no Activated when the message box closes, so Subscribe is shown here.
+        CheckPanel()
 
     End Sub
 

@@ -28,6 +28,7 @@ Public Class WebServiceTests
         Assert.Equal("0", form.txtCreditsAvailable.Text)
         Assert.Equal(form.txtMessage.Text, Messages.Last)
         Assert.Contains("<LICENSEKEY>040000000000</LICENSEKEY>", Settings())
+        Assert.True(form.btnSubscribe.Visible)
     End Sub
 
     <Fact>
