@@ -1,8 +1,8 @@
 Public Class frmFreeLicense
 
     ''' <summary>
-    ''' Asks the web service for a free license key, saves it and closes, so that the main form's
-    ''' Activated shows it.
+    ''' Asks the web service for a free license key, saves it and closes, so that the main form
+    ''' shows it.
     ''' </summary>
     Private Sub btnSubmit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmit.Click
 
