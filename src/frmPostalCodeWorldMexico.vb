@@ -188,7 +188,7 @@ Partial Public Class frmPostalCodeWorldMexico
     ''' This runs again whenever the form regains focus, such as after a dialog closes. It reloads
     ''' txtLicense from License_Key and overwrites unsaved edits.
     ''' </summary>
-    Private Sub frmZIPCodeWorldUS_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmPostalCodeWorldMexico_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         CheckPanel()
     End Sub
 
