@@ -48,12 +48,12 @@ Partial Public Class frmPostalCodeWorldMexico
 
             Case "Free License"
 
-                Dim frmFRMFreeLicense As New frmFreeLicense
-                frmFRMFreeLicense.Owner = Me
-                frmFRMFreeLicense.ShowDialog(Me)
+                Dim frmFreeLicense As New frmFreeLicense
+                frmFreeLicense.Owner = Me
+                frmFreeLicense.ShowDialog(Me)
                 ' Mono raises no Activated when a dialog closes, so the new key is shown here.
                 CheckPanel()
-                frmFRMFreeLicense = Nothing
+                frmFreeLicense = Nothing
 
             Case "Subscribe"
 
