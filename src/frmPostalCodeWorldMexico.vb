@@ -147,7 +147,7 @@ Partial Public Class frmPostalCodeWorldMexico
     Private Sub Process()
 
         Dim objPostalCodeWorld As New PostalCodeWorldMexico_WebService.PostalCodeWorldMexico_WebService
-        Dim objQuery As New PostalCodeWorldMexico_WebService.POSTALCODEWORLD_MEXICO
+        Dim objQuery As PostalCodeWorldMexico_WebService.POSTALCODEWORLD_MEXICO
 
         Try
             objQuery = objPostalCodeWorld.PostalCodeWorld_Mexico(txtLookup.Text, txtLicense.Text)
